@@ -33,4 +33,14 @@ Public Class LoadFormTests
         Assert.False(splash.Visible)
         Assert.True(My.Forms.MainForm.Visible)
     End Sub
+
+    <Fact>
+    Public Sub ClosingTheMainWindowClosesTheSplash()
+        Dim splash = My.Forms.loadForm
+        splash.Show()
+        splash.Hide()
+        My.Forms.MainForm.Show()
+        My.Forms.MainForm.Close()
+        Assert.True(splash.IsDisposed)
+    End Sub
 End Class
